@@ -15,7 +15,7 @@ Public Class formpsexec
 
         machineadmin = textippsexec.Text
         app = "c:\windows\psexec.exe"
-        admin = "-u " & serverdomain & "\" & userdomain & " " & "-p " & passdomain
+        admin = "-u " & globalvar.serverdomain & "\" & globalvar.userdomain & " " & "-p " & globalvar.passdomain
 
         myPCName = "cmd.exe"
 
