@@ -121,6 +121,8 @@ Public Class formpingtools
                     textboxtracert.Text += recebo & vbCrLf
                     Application.DoEvents()
                 End While
+                ' A tracert that ends before the loop reads it leaves its lines in the pipe.
+                textboxtracert.Text += atualize.StandardOutput.ReadToEnd()
                 textboxtracert.Text += "Completed"
             ElseIf tabsnet.SelectedIndex = 2 Then
             End If
