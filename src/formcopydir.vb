@@ -161,6 +161,9 @@ Err1:
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click
+        ' Closing first ends the modal loop, which under Mono leaves the menu disabled when the
+        ' dialog is only disposed.
+        Me.Close()
         Me.Dispose()
     End Sub
 

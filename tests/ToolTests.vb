@@ -114,7 +114,7 @@ Public Class ToolTests
     End Sub
 
     <Fact>
-    Public Sub CopiesAFolderToEachHostOfAListFileToCAndToACustomPath()
+    Public Sub CopiesAFolderToEachHostOfAListFileToCAndToACustomPathThenCloses()
         Dim source = IO.Path.Combine(Environment.CurrentDirectory, "copy-source")
         Dim hosts = IO.Path.Combine(Environment.CurrentDirectory, "hosts.txt")
         IO.Directory.CreateDirectory(source)
@@ -141,7 +141,9 @@ Public Class ToolTests
                 results.Add(t.boxresult.Text)
                 t.btnclear.PerformClick()
                 results.Add(t.boxresult.Text & t.textipremote.Text)
+                t.btnexit.PerformClick()
             End Sub)
+        Assert.True(Global.LordeLio.My.MyProject.Forms.formtechmenu.Enabled)
         Assert.Equal(String.Join(vbNewLine, {"127.0.0.1 successfully copied files", "localhost successfully copied files",
                      "127.0.0.1 successfully copied files", "localhost successfully copied files", ""}), results(0))
         Assert.Equal("", results(1))
