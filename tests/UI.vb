@@ -49,7 +49,7 @@ Module UI
     End Function
 
     ''' <summary>
-    ''' Runs click; each modal window that it shows is handed once to onShown, which must close it.
+    ''' Runs click; each modal window that it shows is handed once to onShown, and closed if still open.
     ''' Returns the windows shown, in order.
     ''' </summary>
     Function Modal(ByVal click As Action, ByVal onShown As Action(Of Form)) As List(Of Form)
