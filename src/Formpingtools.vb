@@ -152,7 +152,7 @@ Public Class formpingtools
             lbnerror.Text = ""
             lbnok.Text = ""
         Else
-            If My.Computer.Network.Ping(textipp) Then
+            If pingip(textipp) Then
                 lbnok.Text = "CONNECTED"
             Else
                 lbnerror.Text = "FAIL"

@@ -18,7 +18,7 @@ Public Class formcopydir
             ' exclusive.
             If checkcstring.Checked Then
                 For Each line As String In textipremote.Lines
-                    If My.Computer.Network.Ping(line) Then
+                    If pingip(line) Then
                         ' From here a failure in the copy jumps to the err label, which writes the
                         ' error text next to the host name.
                         On Error GoTo err
@@ -56,7 +56,7 @@ err:
 
             ElseIf checkpath.Checked Then
                 For Each line As String In textipremote.Lines
-                    If My.Computer.Network.Ping(line) Then
+                    If pingip(line) Then
                         On Error GoTo err1
 
                         ' The custom path is appended after the share, e.g. host PC01 and

@@ -15,7 +15,7 @@ Public Class formcstring
             MsgBox("Please Insert IP Address", MsgBoxStyle.Exclamation, vbNullString)
             lbn2.Text = ""
         Else
-            If My.Computer.Network.Ping(cstring) Then
+            If pingip(cstring) Then
                 Shell(wrapper & " " & cstring, AppWinStyle.NormalFocus)
             Else
                 lbn2.Text = "Incorrect IP Address or machine is off"

@@ -48,7 +48,7 @@ Public Class formipkill
         Else
             ' If the computer does not answer, the utility is not started and only lbnerror is
             ' set.
-            If My.Computer.Network.Ping(ipaddreskill) Then
+            If pingip(ipaddreskill) Then
                 richtextkill.Text = ""
                 Dim pingg As New Process
                 With pingg.StartInfo

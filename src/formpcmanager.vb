@@ -9,7 +9,7 @@ Public Class formpcmanager
             MsgBox("Please Insert IP Address", MsgBoxStyle.Exclamation)
             lbnerror.Text = ""
         Else
-            If My.Computer.Network.Ping(localip) = True Then
+            If pingip(localip) = True Then
                 ' With /c, cmd exits once it has started the console. Hide keeps the cmd window
                 ' out of sight.
                 Shell(runcmd & " " & mgremote & localip, AppWinStyle.Hide)

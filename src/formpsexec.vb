@@ -30,7 +30,7 @@ Public Class formpsexec
             lbnerror.Text = "IP Address is shutdown or Incorrect"
             Exit Sub
         End If
-        If My.Computer.Network.Ping(machineadmin) Then
+        If pingip(machineadmin) Then
 
             ' Wait is False, so PsExec runs in its own window without blocking this dialog.
             Shell(app & " " & admin & " \\" & machineadmin & " " & myPCName, AppWinStyle.NormalFocus, False, -1)

@@ -26,7 +26,7 @@ Public Class formservices
             lbnerror.Text = "IP Address is shutdown or Incorrect"
             Exit Sub
         End If
-        If My.Computer.Network.Ping(machineadmin) Then
+        If pingip(machineadmin) Then
 
             ' Hide applies only to the cmd window, since the Services console opens its own
             ' window. Wait is False, so the call returns without waiting for it.

@@ -15,7 +15,7 @@ Public Class rdp
         End If
         ' Blocks the window until a reply or timeout; a host that drops pings counts as
         ' unreachable and no session starts.
-        If My.Computer.Network.Ping(ip) = True Then
+        If pingip(ip) = True Then
             lbnping.Text = "Ping Test correct"
         Else
             lbnerror.Text = "IP Address is shutdown or incorrect"

@@ -81,6 +81,24 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub ToolsShowTheirErrorForAnAddressOfNoHost()
+        ' Spaces find no host here without a lookup; 0.0.0.0 passes the host-name check of PsExec and Services.
+        Dim tools As New Dictionary(Of Func(Of formtechmenu, Button), String()) From {
+            {Function(m) m.btnrdp, {"txtip", "btnok", "lbnerror", "  ", "IP Address is shutdown or incorrect"}},
+            {Function(m) m.btnpcmanager, {"textipmgmt", "btnmgmt", "lbnerror", "  ", "IP Address is shutdown or Incorrect"}},
+            {Function(m) m.btncstring, {"textipcstring", "btncstring", "lbn2", "  ", "Incorrect IP Address or machine is off"}},
+            {Function(m) m.btnpingtools, {"textip", "btnfast", "lbnerror", "  ", "FAIL"}},
+            {Function(m) m.btnpsexec, {"textippsexec", "btnpsexec", "lbnerror", "0.0.0.0", "IP Address is shutdown or Incorrect"}},
+            {Function(m) m.btnservices, {"textipservices", "btnservices", "lbnerror", "0.0.0.0", "IP Address is shutdown or Incorrect"}}}
+        For Each tool In tools
+            Dim shown = UI.FromMenu(Of Form)(tool.Key,
+                Sub(t) UI.Submit(t.Controls.Find(tool.Value(0), True).Single(), tool.Value(3), DirectCast(t.Controls.Find(tool.Value(1), True).Single(), Button)))
+            Assert.Equal(tool.Value(4), shown.Controls.Find(tool.Value(2), True).Single().Text)
+        Next
+        Assert.Empty(UI.Recorded(0))
+    End Sub
+
+    <Fact>
     Public Sub ComputerManagementOpensForTheAddress()
         UI.FromMenu(Of formpcmanager)(Function(m) m.btnpcmanager, Sub(t) UI.Submit(t.textipmgmt, "127.0.0.1", t.btnmgmt))
         Assert.Equal("cmd.exe /c compmgmt.msc /computer:127.0.0.1", UI.Recorded(1).Single())
@@ -111,6 +129,13 @@ Public Class ToolTests
             Assert.True(running.WaitForExit(5000))
             Assert.Contains("Process lordelio-victim killed: " & running.Id, tool.richtextkill.Text)
         Next
+        Dim noHost = UI.FromMenu(Of formipkill)(Function(m) m.btnipkill,
+            Sub(t)
+                t.textipkill.Text = "  "
+                UI.Submit(t.textnamekill, "lordelio-victim", t.btnkill)
+                UI.WaitFor(Function() t.btnkill.Enabled)
+            End Sub)
+        Assert.Equal("IP Address Is shutdown or incorrect ", noHost.lbnerror.Text)
     End Sub
 
     <Fact>
