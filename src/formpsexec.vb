@@ -15,7 +15,9 @@ Public Class formpsexec
 
         machineadmin = textippsexec.Text
         app = "c:\windows\psexec.exe"
-        admin = "-u " & globalvar.serverdomain & "\" & globalvar.userdomain & " " & "-p " & globalvar.passdomain
+        ' No -p: PsExec asks for the password in its own window, which keeps it off the command line
+        ' that any process listing shows.
+        admin = "-u " & globalvar.serverdomain & "\" & globalvar.userdomain
 
         myPCName = "cmd.exe"
 

@@ -70,7 +70,7 @@ Public Class ToolTests
     <Fact>
     Public Sub PsExecAndServicesStartTheirCommandAndRefuseTextThatIsNoHostName()
         UI.FromMenu(Of formpsexec)(Function(m) m.btnpsexec, Sub(t) UI.Submit(t.textippsexec, "localhost", t.btnpsexec))
-        Assert.Equal("psexec.exe -u corp\tech -p secret \\localhost cmd.exe", UI.Recorded(1).Single())
+        Assert.Equal("psexec.exe -u corp\tech \\localhost cmd.exe", UI.Recorded(1).Single())
         UI.FromMenu(Of formservices)(Function(m) m.btnservices, Sub(t) UI.Submit(t.textipservices, "127.0.0.2", t.btnservices))
         Assert.Equal("cmd.exe /c services.msc /computer:127.0.0.2", UI.Recorded(1).Single())
         Dim psexec = UI.FromMenu(Of formpsexec)(Function(m) m.btnpsexec, Sub(t) UI.Submit(t.textippsexec, "no host!", t.btnpsexec))
