@@ -2,8 +2,9 @@ Public Class rdp
 
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
         Dim pf, ip, short1, short2, full As String
-        ' Rooted without a drive letter, so it resolves against the current drive.
-        pf = "\Windows\System32\mstsc.exe"
+        ' Rooted without a drive letter, so the system drive goes in front: alone it would resolve
+        ' against the current drive, which need not hold Windows.
+        pf = Environ("SystemDrive") & "\Windows\System32\mstsc.exe"
         full = "/admin  /f"
         short1 = "/admin /w 1024 /h 768"
         short2 = "/admin /w 800 /h 600"
