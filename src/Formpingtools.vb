@@ -1,20 +1,21 @@
 Public Class formpingtools
     ''' <summary>
-    ''' Runs on the BackgroundWorker thread through DoWork. The selected tab decides the tool: index
-    ''' 0 runs ping, 1 runs tracert, and 2 does nothing.
+    ''' Runs on the BackgroundWorker thread through DoWork, so each use of a control goes through
+    ''' Invoke, to the window's thread. The selected tab decides the tool: index 0 runs ping, 1 runs
+    ''' tracert, and 2 does nothing.
     ''' </summary>
     Private Sub pingfuncion()
 
-        textboxping.Text = ""
-        textboxtracert.Text = ""
-        Dim textipp As String = textip.Text
-        If textip.Text = "" Then
+        Me.Invoke(Sub() textboxping.Text = "")
+        Me.Invoke(Sub() textboxtracert.Text = "")
+        Dim textipp As String = Me.Invoke(Function() textip.Text)
+        If textipp = "" Then
             MsgBox("Please Insert IP Address", MsgBoxStyle.Exclamation)
-            textboxping.Text = ""
-            textboxtracert.Text = ""
+            Me.Invoke(Sub() textboxping.Text = "")
+            Me.Invoke(Sub() textboxtracert.Text = "")
         Else
 
-            If tabsnet.SelectedIndex = 0 Then
+            If Me.Invoke(Function() tabsnet.SelectedIndex) = 0 Then
                 Dim atualize As System.Diagnostics.Process = New System.Diagnostics.Process
                 atualize.StartInfo.FileName = "c:\windows\system32\ping.exe"
 
@@ -44,7 +45,7 @@ Public Class formpingtools
 
                 If duplicate = False Then
 
-                    textip.Items.Add(textipp)
+                    Me.Invoke(Sub() textip.Items.Add(textipp))
                 End If
 
                 While Not atualize.HasExited
@@ -59,7 +60,7 @@ Public Class formpingtools
                         ' ReadLine blocks until ping prints again. Stop therefore takes effect on
                         ' the next output line, not instantly.
                         If backstart.CancellationPending Then
-                            textboxping.Text += "Cancell" & vbCrLf
+                            Me.Invoke(Sub() textboxping.Text += "Cancell" & vbCrLf)
                             atualize.Kill()
 
 
@@ -68,11 +69,14 @@ Public Class formpingtools
                             Exit Sub
                         End If
                     End If
-                    textboxping.Text += recebo & vbCrLf
+                    Me.Invoke(Sub() textboxping.Text += recebo & vbCrLf)
                     Application.DoEvents()
                 End While
-                textboxping.Text = "Completed"
-            ElseIf tabsnet.SelectedIndex = 1 Then
+                ' A ping that ends by itself, as for a host that cannot be found, keeps its lines,
+                ' those left in the pipe included, above "Completed".
+                Me.Invoke(Sub() textboxping.Text += atualize.StandardOutput.ReadToEnd())
+                Me.Invoke(Sub() textboxping.Text += "Completed")
+            ElseIf Me.Invoke(Function() tabsnet.SelectedIndex) = 1 Then
                 Dim atualize As System.Diagnostics.Process = New System.Diagnostics.Process
                 atualize.StartInfo.FileName = "c:\windows\system32\tracert.exe"
 
@@ -97,7 +101,7 @@ Public Class formpingtools
 
                 If duplicate = False Then
 
-                    textip.Items.Add(textipp)
+                    Me.Invoke(Sub() textip.Items.Add(textipp))
                 End If
 
                 While Not atualize.HasExited
@@ -111,20 +115,20 @@ Public Class formpingtools
                         ' Same rule as for ping: a silent tracert hop delays cancellation until
                         ' the next line is printed.
                         If backstart.CancellationPending Then
-                            textboxtracert.Text += "Cancell" & vbCrLf
+                            Me.Invoke(Sub() textboxtracert.Text += "Cancell" & vbCrLf)
                             atualize.Kill()
 
 
                             Exit Sub
                         End If
                     End If
-                    textboxtracert.Text += recebo & vbCrLf
+                    Me.Invoke(Sub() textboxtracert.Text += recebo & vbCrLf)
                     Application.DoEvents()
                 End While
                 ' A tracert that ends before the loop reads it leaves its lines in the pipe.
-                textboxtracert.Text += atualize.StandardOutput.ReadToEnd()
-                textboxtracert.Text += "Completed"
-            ElseIf tabsnet.SelectedIndex = 2 Then
+                Me.Invoke(Sub() textboxtracert.Text += atualize.StandardOutput.ReadToEnd())
+                Me.Invoke(Sub() textboxtracert.Text += "Completed")
+            ElseIf Me.Invoke(Function() tabsnet.SelectedIndex) = 2 Then
             End If
         End If
     End Sub
@@ -194,6 +198,14 @@ Public Class formpingtools
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Like Exit, which is off while a job runs, closing waits for the job's end or Stop; the window
+    ''' would otherwise go while a ping that never ends runs on.
+    ''' </summary>
+    Private Sub formpingtools_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = backstart.IsBusy
+    End Sub
+
     Private Sub formpingtools_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
@@ -202,9 +214,6 @@ Public Class formpingtools
 
     Private Sub formpingtools_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         btnstop.Enabled = False
-        ' pingfuncion writes to the text boxes and combo box from the BackgroundWorker thread.
-        ' Turning this check off stops WinForms throwing cross-thread exceptions for those writes.
-        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
     Private Sub backstart_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles backstart.DoWork

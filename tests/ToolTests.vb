@@ -179,19 +179,31 @@ Public Class ToolTests
 
     <Fact>
     Public Sub NetworkToolFastPingsPingsUntilStopAndTraces()
+        Dim offThread = False
+        Dim openWhilePinging = False
         Dim tool = UI.FromMenu(Of formpingtools)(Function(m) m.btnpingtools,
             Sub(t)
+                AddHandler t.textboxping.TextChanged, Sub() offThread = offThread OrElse t.textboxping.InvokeRequired
+                AddHandler t.textboxtracert.TextChanged, Sub() offThread = offThread OrElse t.textboxtracert.InvokeRequired
                 UI.Submit(t.textip, "127.0.0.1", t.btnfast)
                 t.btnstart.PerformClick()
                 UI.WaitFor(Function() t.textboxping.Text.Contains("bytes from 127.0.0.1"))
+                t.Close()
+                openWhilePinging = t.Visible
                 t.btnstop.PerformClick()
                 UI.WaitFor(Function() t.btnstart.Enabled)
                 Assert.Empty(Process.GetProcessesByName("ping"))
                 Assert.Contains("Cancell", t.textboxping.Text)
+                UI.Submit(t.textip, "  ", t.btnstart)
+                UI.WaitFor(Function() t.btnstart.Enabled)
+                Assert.Matches("^ping: [^\r\n]+\s+Completed$", t.textboxping.Text)
+                t.textip.Text = "127.0.0.1"
                 t.tabsnet.SelectedIndex = 1
                 t.btnstart.PerformClick()
                 UI.WaitFor(Function() t.btnstart.Enabled)
             End Sub)
+        Assert.True(openWhilePinging)
+        Assert.False(offThread)
         Assert.Equal("CONNECTED", tool.lbnok.Text)
         Assert.Contains("traceroute to 127.0.0.1", tool.textboxtracert.Text)
         Assert.EndsWith("Completed", tool.textboxtracert.Text)
