@@ -12,20 +12,20 @@ Public Class formipkill
         If e.KeyCode = Keys.Escape Then Me.Close()
     End Sub
     Private Sub formipkill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Lets processkill, which runs on the worker thread, read and set this form's controls
-        ' without a cross-thread exception.
-        CheckForIllegalCrossThreadCalls = False
     End Sub
+    ''' <summary>
+    ''' Runs on the worker thread, so it reads and sets this form's controls through Invoke.
+    ''' </summary>
     Private Sub processkill()
-        Dim ipaddreskill As String = textipkill.Text
-        Dim processkill As String = textnamekill.Text
+        Dim ipaddreskill As String = Me.Invoke(Function() textipkill.Text)
+        Dim processkill As String = Me.Invoke(Function() textnamekill.Text)
         Dim results As String
-        lbnerror.Text = ""
+        Me.Invoke(Sub() lbnerror.Text = "")
         ' An empty process name stops here and nothing is started. An empty IP address means the
         ' local computer.
-        If textnamekill.Text = "" Then
+        If processkill = "" Then
             MsgBox("Please inser name Processs to kill", MsgBoxStyle.Exclamation)
-        ElseIf textipkill.Text = "" Then
+        ElseIf ipaddreskill = "" Then
             Dim pingg As New Process
             With pingg.StartInfo
                 .FileName = "c:\windows\pskill.exe"
@@ -43,13 +43,13 @@ Public Class formipkill
             Threading.Thread.Sleep(2000)
             ' Only standard output is shown in the window.
             results = pingg.StandardOutput.ReadToEnd
-            richtextkill.Text = results
-            textnamekill.Clear()
+            Me.Invoke(Sub() richtextkill.Text = results)
+            Me.Invoke(Sub() textnamekill.Clear())
         Else
             ' If the computer does not answer, the utility is not started and only lbnerror is
             ' set.
             If pingip(ipaddreskill) Then
-                richtextkill.Text = ""
+                Me.Invoke(Sub() richtextkill.Text = "")
                 Dim pingg As New Process
                 With pingg.StartInfo
                     .FileName = "c:\windows\pskill.exe"
@@ -66,11 +66,11 @@ Public Class formipkill
                 pingg.Start()
                 Threading.Thread.Sleep(2000)
                 results = pingg.StandardOutput.ReadToEnd
-                richtextkill.Text = results
+                Me.Invoke(Sub() richtextkill.Text = results)
             Else
-                lbnerror.Text = "IP Address Is shutdown or incorrect "
+                Me.Invoke(Sub() lbnerror.Text = "IP Address Is shutdown or incorrect ")
             End If
-            textnamekill.Clear()
+            Me.Invoke(Sub() textnamekill.Clear())
         End If
     End Sub
 

@@ -118,10 +118,12 @@ Public Class ToolTests
     Public Sub KillEndsTheProcessHereAndThroughTheRemoteForm()
         Dim victim = IO.Path.Combine(Environment.CurrentDirectory, "lordelio-victim")
         IO.File.Copy("/bin/sleep", victim, True)
+        Dim offThread = False
         For Each host In {"", "127.0.0.1"}
             Dim running = Process.Start(victim, "60")
             Dim tool = UI.FromMenu(Of formipkill)(Function(m) m.btnipkill,
                 Sub(t)
+                    AddHandler t.richtextkill.TextChanged, Sub() offThread = offThread OrElse t.richtextkill.InvokeRequired
                     t.textipkill.Text = host
                     UI.Submit(t.textnamekill, "lordelio-victim", t.btnkill)
                     UI.WaitFor(Function() t.btnkill.Enabled)
@@ -129,6 +131,7 @@ Public Class ToolTests
             Assert.True(running.WaitForExit(5000))
             Assert.Contains("Process lordelio-victim killed: " & running.Id, tool.richtextkill.Text)
         Next
+        Assert.False(offThread)
         Dim noHost = UI.FromMenu(Of formipkill)(Function(m) m.btnipkill,
             Sub(t)
                 t.textipkill.Text = "  "
