@@ -5,11 +5,15 @@ Public Class formcopydir
 
 
 
+    ''' <summary>
+    ''' Runs on the BackgroundWorker thread: it reads the boxes through boxtext and boxlines and hands
+    ''' each result line to ReportProgress, so the controls are used on the window's thread only.
+    ''' </summary>
     Private Sub copydirfuncion()
 
         ' The run starts only if the text box still holds exactly the path last chosen in the
         ' folder browser, so a path typed by hand that differs is refused.
-        If textcopyroot.Text <> FolderBrowserDialog1.SelectedPath Then
+        If boxtext(textcopyroot) <> FolderBrowserDialog1.SelectedPath Then
             MsgBox("Please define directory", MsgBoxStyle.Exclamation)
         Else
 
@@ -17,7 +21,7 @@ Public Class formcopydir
             ' If both boxes were checked, C$ would win; the two CheckedChanged handlers keep them
             ' exclusive.
             If checkcstring.Checked Then
-                For Each line As String In textipremote.Lines
+                For Each line As String In boxlines(textipremote)
                     If pingip(line) Then
                         ' From here a failure in the copy jumps to the err label, which writes the
                         ' error text next to the host name.
@@ -25,12 +29,12 @@ Public Class formcopydir
 
                         ' Overwrite is True, so existing files with the same names on the remote
                         ' side are replaced.
-                        My.Computer.FileSystem.CopyDirectory(textcopyroot.Text, "\\" & line & "\c$\", True)
-                        boxresult.Text += line & " successfully copied files" & vbNewLine
+                        My.Computer.FileSystem.CopyDirectory(boxtext(textcopyroot), "\\" & line & "\c$\", True)
+                        BackgroundWorker1.ReportProgress(0, line & " successfully copied files" & vbNewLine)
                         System.Threading.Thread.Sleep(500)
 
                     Else
-                        boxresult.Text += line & "  " & "Ping timeout" & vbNewLine
+                        BackgroundWorker1.ReportProgress(0, line & "  " & "Ping timeout" & vbNewLine)
 
                     End If
 
@@ -39,47 +43,50 @@ Public Class formcopydir
                     If BackgroundWorker1.CancellationPending Then
 
 
-                        boxresult.Text += "Process Cancelled" + vbNewLine
+                        BackgroundWorker1.ReportProgress(0, "Process Cancelled" + vbNewLine)
 
                         Exit Sub
                     End If
 
 ' This label is also reached by normal fall-through after each host, so the empty-description
-' check keeps successful hosts from getting an extra line.
+' check keeps successful hosts from getting an extra line. GoTo -1 then ends the handling of an
+' error, so the handler catches the next host's error too and no old text is written again.
 err:
                     If Err.Description <> "" Then
-                        boxresult.Text = boxresult.Text & line & "   " & Err.Description & vbNewLine
+                        BackgroundWorker1.ReportProgress(0, line & "   " & Err.Description & vbNewLine)
                     End If
+                    On Error GoTo -1
 
 
                 Next
 
             ElseIf checkpath.Checked Then
-                For Each line As String In textipremote.Lines
+                For Each line As String In boxlines(textipremote)
                     If pingip(line) Then
                         On Error GoTo err1
 
                         ' The custom path is appended after the share, e.g. host PC01 and
                         ' "apps\tool\" give \\PC01\c$\apps\tool\.
-                        My.Computer.FileSystem.CopyDirectory(textcopyroot.Text, "\\" & line & "\c$" & "\" & textcopydest.Text, True)
-                        boxresult.Text += line & " successfully copied files" & vbNewLine
+                        My.Computer.FileSystem.CopyDirectory(boxtext(textcopyroot), "\\" & line & "\c$" & "\" & boxtext(textcopydest), True)
+                        BackgroundWorker1.ReportProgress(0, line & " successfully copied files" & vbNewLine)
                         System.Threading.Thread.Sleep(500)
 
                     Else
-                        boxresult.Text += line & "  " & "Ping timeout" & vbNewLine
+                        BackgroundWorker1.ReportProgress(0, line & "  " & "Ping timeout" & vbNewLine)
 
                     End If
 
                     If BackgroundWorker1.CancellationPending Then
-                        boxresult.Text += "Process Cancelled" + vbNewLine
+                        BackgroundWorker1.ReportProgress(0, "Process Cancelled" + vbNewLine)
 
                         Exit Sub
                     End If
 
 Err1:
                     If Err.Description <> "" Then
-                        boxresult.Text = boxresult.Text & line & "   " & Err.Description & vbNewLine
+                        BackgroundWorker1.ReportProgress(0, line & "   " & Err.Description & vbNewLine)
                     End If
+                    On Error GoTo -1
 
 
                 Next
@@ -89,6 +96,30 @@ Err1:
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The text and the lines of a box, read on the window's thread for copydirfuncion, which as it
+    ''' has an On Error handler can hold no lambda itself.
+    ''' </summary>
+    Private Function boxtext(ByVal box As TextBox) As String
+        Return Me.Invoke(Function() box.Text)
+    End Function
+
+    Private Function boxlines(ByVal box As TextBox) As String()
+        Return Me.Invoke(Function() box.Lines)
+    End Function
+
+    Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
+        boxresult.Text += e.UserState
+    End Sub
+
+    ''' <summary>
+    ''' Like CLOSE, which is off while a copy runs, closing waits for its end or CANCEL, as the copy
+    ''' goes on reading this window's boxes.
+    ''' </summary>
+    Private Sub formcopydir_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = BackgroundWorker1.IsBusy
     End Sub
 
     Private Sub formcopydir_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -101,9 +132,6 @@ Err1:
 
     End Sub
     Private Sub copydir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The copy runs on the BackgroundWorker thread and reads and writes these controls
-        ' directly, which needs this check turned off.
-        Control.CheckForIllegalCrossThreadCalls = False
         checkcstring.Checked = True
         lbncustominfo.Enabled = False
         btncancel.Enabled = False

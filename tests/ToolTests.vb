@@ -181,6 +181,37 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub CopyWritesTheFailureOfEachHostAndGoesOnAndStaysOpenWhileItRuns()
+        ' A file where the C$ folder of 127.0.0.2 would go makes each copy there fail.
+        IO.File.WriteAllText("\\127.0.0.2\c$\", "")
+        Dim source = IO.Path.Combine(Environment.CurrentDirectory, "copy-source")
+        IO.Directory.CreateDirectory(source)
+        Dim offThread = False
+        Dim openWhileBusy = False
+        Dim results = ""
+        UI.FromMenu(Of formcopydir)(Function(m) m.btncopydir,
+            Sub(t)
+                AddHandler t.boxresult.TextChanged, Sub() offThread = offThread OrElse t.boxresult.InvokeRequired
+                t.FolderBrowserDialog1.SelectedPath = source
+                t.textcopyroot.Text = source
+                t.textipremote.Text = String.Join(vbCrLf, {"  ", "127.0.0.2", "127.0.0.2", "localhost"})
+                t.btncopyrun.PerformClick()
+                t.Close()
+                openWhileBusy = t.Visible
+                UI.WaitFor(Function() t.btncopyrun.Enabled)
+                results = t.boxresult.Text
+                t.btnclear.PerformClick()
+                t.btnexit.PerformClick()
+            End Sub)
+        Dim lines = results.Split({vbNewLine}, StringSplitOptions.None)
+        Assert.Equal("    Ping timeout", lines(0))
+        Assert.All({lines(1), lines(2)}, Sub(l) Assert.StartsWith("127.0.0.2   Could not complete operation", l))
+        Assert.Equal({"localhost successfully copied files", ""}, lines.Skip(3))
+        Assert.True(openWhileBusy)
+        Assert.False(offThread)
+    End Sub
+
+    <Fact>
     Public Sub NetworkToolFastPingsPingsUntilStopAndTraces()
         Dim offThread = False
         Dim openWhilePinging = False
