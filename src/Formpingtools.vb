@@ -74,8 +74,8 @@ Public Class formpingtools
                 End While
                 ' A ping that ends by itself, as for a host that cannot be found, keeps its lines,
                 ' those left in the pipe included, above "Completed".
-                Me.Invoke(Sub() textboxping.Text += atualize.StandardOutput.ReadToEnd())
-                Me.Invoke(Sub() textboxping.Text += "Completed")
+                Dim rest As String = atualize.StandardOutput.ReadToEnd()
+                Me.Invoke(Sub() textboxping.Text += rest & "Completed")
             ElseIf Me.Invoke(Function() tabsnet.SelectedIndex) = 1 Then
                 Dim atualize As System.Diagnostics.Process = New System.Diagnostics.Process
                 atualize.StartInfo.FileName = "c:\windows\system32\tracert.exe"
@@ -126,8 +126,8 @@ Public Class formpingtools
                     Application.DoEvents()
                 End While
                 ' A tracert that ends before the loop reads it leaves its lines in the pipe.
-                Me.Invoke(Sub() textboxtracert.Text += atualize.StandardOutput.ReadToEnd())
-                Me.Invoke(Sub() textboxtracert.Text += "Completed")
+                Dim rest As String = atualize.StandardOutput.ReadToEnd()
+                Me.Invoke(Sub() textboxtracert.Text += rest & "Completed")
             ElseIf Me.Invoke(Function() tabsnet.SelectedIndex) = 2 Then
             End If
         End If
