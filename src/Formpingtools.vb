@@ -62,6 +62,7 @@ Public Class formpingtools
                         If backstart.CancellationPending Then
                             Me.Invoke(Sub() textboxping.Text += "Cancell" & vbCrLf)
                             atualize.Kill()
+                            atualize.Dispose()
 
 
                             ' Exit Sub skips the "Completed" line. RunWorkerCompleted still fires
@@ -76,6 +77,7 @@ Public Class formpingtools
                 ' those left in the pipe included, above "Completed".
                 Dim rest As String = atualize.StandardOutput.ReadToEnd()
                 Me.Invoke(Sub() textboxping.Text += rest & "Completed")
+                atualize.Dispose()
             ElseIf Me.Invoke(Function() tabsnet.SelectedIndex) = 1 Then
                 Dim atualize As System.Diagnostics.Process = New System.Diagnostics.Process
                 atualize.StartInfo.FileName = "c:\windows\system32\tracert.exe"
@@ -117,6 +119,7 @@ Public Class formpingtools
                         If backstart.CancellationPending Then
                             Me.Invoke(Sub() textboxtracert.Text += "Cancell" & vbCrLf)
                             atualize.Kill()
+                            atualize.Dispose()
 
 
                             Exit Sub
@@ -128,6 +131,7 @@ Public Class formpingtools
                 ' A tracert that ends before the loop reads it leaves its lines in the pipe.
                 Dim rest As String = atualize.StandardOutput.ReadToEnd()
                 Me.Invoke(Sub() textboxtracert.Text += rest & "Completed")
+                atualize.Dispose()
             ElseIf Me.Invoke(Function() tabsnet.SelectedIndex) = 2 Then
             End If
         End If

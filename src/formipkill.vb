@@ -43,6 +43,7 @@ Public Class formipkill
             Threading.Thread.Sleep(2000)
             ' Only standard output is shown in the window.
             results = pingg.StandardOutput.ReadToEnd
+            pingg.Dispose()
             Me.Invoke(Sub() richtextkill.Text = results)
             Me.Invoke(Sub() textnamekill.Clear())
         Else
@@ -66,6 +67,7 @@ Public Class formipkill
                 pingg.Start()
                 Threading.Thread.Sleep(2000)
                 results = pingg.StandardOutput.ReadToEnd
+                pingg.Dispose()
                 Me.Invoke(Sub() richtextkill.Text = results)
             Else
                 Me.Invoke(Sub() lbnerror.Text = "IP Address Is shutdown or incorrect ")

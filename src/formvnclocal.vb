@@ -25,6 +25,7 @@ Public Class formvnclocal
                         ps.RedirectStandardOutput = True
                         p.StartInfo = ps
                         p.Start()
+                        p.Dispose()
 
                         Dim dupe As Object
                         dupe = False
@@ -46,6 +47,7 @@ Public Class formvnclocal
                         ps.RedirectStandardOutput = True
                         p.StartInfo = ps
                         p.Start()
+                        p.Dispose()
 
                         Dim dupe As Object
                         dupe = False

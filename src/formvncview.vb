@@ -34,6 +34,7 @@ Public Class formvncview
                     ps.RedirectStandardOutput = True
                     p.StartInfo = ps
                     p.Start()
+                    p.Dispose()
 
                     Dim dupe As Object
                     dupe = False

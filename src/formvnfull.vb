@@ -30,6 +30,7 @@ Public Class formvnfull
 
                     tvnc.StartInfo = startInfo
                     tvnc.Start()
+                    tvnc.Dispose()
 
 
                     Dim i As Integer
