@@ -1,6 +1,6 @@
 Public Class formipregedit
 
-    Private Sub btnregedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnipregedit.Click
+    Private Sub btnipregedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnipregedit.Click
         ' The quotes keep the path with spaces together as one program name for Shell.
         Dim Regedit = """C:\Program Files\LordeLio\remote_regedit.exe"""
         Dim ipregedit As String = textipregedit.Text

@@ -137,7 +137,7 @@ Err1:
         btncancel.Enabled = False
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnroot.Click
+    Private Sub btnroot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnroot.Click
 
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             textcopyroot.Text = FolderBrowserDialog1.SelectedPath
@@ -188,7 +188,7 @@ Err1:
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click
+    Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click
         ' Closing first ends the modal loop, which under Mono leaves the menu disabled when the
         ' dialog is only disposed.
         Me.Close()
@@ -243,7 +243,7 @@ Err1:
         btnexit.Enabled = True
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
+    Private Sub btncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
         ' This only raises CancellationPending; the copy loop polls it.
         BackgroundWorker1.CancelAsync()
 
@@ -260,7 +260,7 @@ Err1:
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclear.Click
+    Private Sub btnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclear.Click
         boxresult.Clear()
         textipremote.Clear()
     End Sub

@@ -2,7 +2,7 @@ Imports System
 Imports System.DirectoryServices
 Public Class formcstring
 
-    Private Sub btnregedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncstring.Click
+    Private Sub btncstring_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncstring.Click
         ' Quotes keep the space in "Program Files" from splitting the path on Shell's command
         ' line.
         Dim wrapper As String = """C:\Program Files\LordeLio\cstring_menu.exe"""

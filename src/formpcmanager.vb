@@ -1,5 +1,5 @@
 Public Class formpcmanager
-    Private Sub btnvncfull_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmgmt.Click
+    Private Sub btnmgmt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmgmt.Click
         Dim localip As String = textipmgmt.Text
         Dim runcmd As String = "c:\windows\system32\cmd.exe"
         Dim mgremote As String = "/c compmgmt.msc /computer:"

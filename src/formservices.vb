@@ -5,7 +5,7 @@ Public Class formservices
     ''' Same checks as the PsExec dialog. The dialog closes only after the console has been launched
     ''' and otherwise stays open with the error shown.
     ''' </summary>
-    Private Sub btnmgmt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnservices.Click
+    Private Sub btnservices_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnservices.Click
 
 
         Dim machineadmin As String

@@ -15,7 +15,7 @@ Public Class formvncview
     ''' <summary>
     ''' Starts a view-only session using the domain user and password from globalvar.
     ''' </summary>
-    Private Sub btnvncfull_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnvncview.Click
+    Private Sub btnvncview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnvncview.Click
      
         Dim ipvncfull As String = comboip.Text
         lbnerrorview.Text = ""

@@ -42,7 +42,7 @@ Public Shared serverdomain As String
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
+    Private Sub btncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
         ' Ends the whole application, not just this window.
         Application.Exit()
     End Sub
