@@ -21,13 +21,13 @@ Public Class formipregedit
                 End If
             End If
             ' The check ignores case, so the list gets each address once, and only after a launch.
-            Dim x As Object = False
+            Dim duplicate As Boolean = False
             For i As Integer = 0 To textipregedit.Items.Count - 1
                 If UCase(ipregedit) = UCase(textipregedit.Items(i)) Then
-                    x = True
+                    duplicate = True
                 End If
             Next
-            If x = False Then
+            If duplicate = False Then
                 textipregedit.Items.Add(ipregedit)
             End If
             Me.Close()

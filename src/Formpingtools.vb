@@ -32,7 +32,7 @@ Public Class formpingtools
 
                 atualize.Start()
                 '************************save log of search*******************
-                Dim duplicate As Object = False
+                Dim duplicate As Boolean = False
                 For I = 0 To textip.Items.Count - 1
                     ' Matching ignores case, so "Host" and "host" are stored once in the dropdown
                     ' history.
@@ -92,7 +92,7 @@ Public Class formpingtools
 
                 atualize.Start()
                 '************************save log of search*******************
-                Dim duplicate As Object = False
+                Dim duplicate As Boolean = False
                 For I = 0 To textip.Items.Count - 1
                     If UCase(textipp) = UCase(textip.Items(I)) Then
                         duplicate = True

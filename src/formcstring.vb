@@ -24,15 +24,15 @@ Public Class formcstring
                 Exit Sub
             End If
 
-            Dim armod As Object = False
+            Dim duplicate As Boolean = False
 
             For x As Integer = 0 To textipcstring.Items.Count - 1
                 ' Case-insensitive match, so a listed address is not added twice.
                 If UCase(cstring) = UCase(textipcstring.Items(x)) Then
-                    armod = True
+                    duplicate = True
                 End If
             Next
-            If armod = False Then
+            If duplicate = False Then
                 textipcstring.Items.Add(cstring)
             End If
             Close()

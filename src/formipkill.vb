@@ -18,20 +18,20 @@ Public Class formipkill
     ''' </summary>
     Private Sub processkill()
         Dim ipaddreskill As String = Me.Invoke(Function() textipkill.Text)
-        Dim processkill As String = Me.Invoke(Function() textnamekill.Text)
+        Dim processname As String = Me.Invoke(Function() textnamekill.Text)
         Dim results As String
         Me.Invoke(Sub() lbnerror.Text = "")
         ' An empty process name stops here and nothing is started. An empty IP address means the
         ' local computer.
-        If processkill = "" Then
+        If processname = "" Then
             MsgBox("Please inser name Processs to kill", MsgBoxStyle.Exclamation)
         ElseIf ipaddreskill = "" Then
-            Dim pingg As New Process
-            With pingg.StartInfo
+            Dim pskill As New Process
+            With pskill.StartInfo
                 .FileName = "c:\windows\pskill.exe"
                 ' Quotes are stripped so the name stays one quoted argument, e.g. my"app becomes
                 ' -t "myapp".
-                .Arguments = "-t """ & processkill.Replace("""", "") & """"
+                .Arguments = "-t """ & processname.Replace("""", "") & """"
                 .RedirectStandardOutput = True
                 .RedirectStandardError = True
                 .RedirectStandardInput = True
@@ -39,11 +39,11 @@ Public Class formipkill
                 .WindowStyle = ProcessWindowStyle.Normal
                 .CreateNoWindow = True
             End With
-            pingg.Start()
+            pskill.Start()
             Threading.Thread.Sleep(2000)
             ' Only standard output is shown in the window.
-            results = pingg.StandardOutput.ReadToEnd
-            pingg.Dispose()
+            results = pskill.StandardOutput.ReadToEnd
+            pskill.Dispose()
             Me.Invoke(Sub() richtextkill.Text = results)
             Me.Invoke(Sub() textnamekill.Clear())
         Else
@@ -51,12 +51,12 @@ Public Class formipkill
             ' set.
             If pingip(ipaddreskill) Then
                 Me.Invoke(Sub() richtextkill.Text = "")
-                Dim pingg As New Process
-                With pingg.StartInfo
+                Dim pskill As New Process
+                With pskill.StartInfo
                     .FileName = "c:\windows\pskill.exe"
                     ' The remote computer is given as \\ followed by the IP address, with the
                     ' domain credentials from globalvar.
-                    .Arguments = "-u " & globalvar.serverdomain & "\" & globalvar.userdomain & " -p " & globalvar.passdomain & " -t \\" & ipaddreskill & " """ & processkill.Replace("""", "") & """"
+                    .Arguments = "-u " & globalvar.serverdomain & "\" & globalvar.userdomain & " -p " & globalvar.passdomain & " -t \\" & ipaddreskill & " """ & processname.Replace("""", "") & """"
                     .RedirectStandardOutput = True
                     .RedirectStandardError = True
                     .RedirectStandardInput = True
@@ -64,10 +64,10 @@ Public Class formipkill
                     .WindowStyle = ProcessWindowStyle.Normal
                     .CreateNoWindow = True
                 End With
-                pingg.Start()
+                pskill.Start()
                 Threading.Thread.Sleep(2000)
-                results = pingg.StandardOutput.ReadToEnd
-                pingg.Dispose()
+                results = pskill.StandardOutput.ReadToEnd
+                pskill.Dispose()
                 Me.Invoke(Sub() richtextkill.Text = results)
             Else
                 Me.Invoke(Sub() lbnerror.Text = "IP Address Is shutdown or incorrect ")

@@ -1,6 +1,6 @@
 Public Class formpcmanager
     Private Sub btnmgmt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmgmt.Click
-        Dim localip As String = textipmgmt.Text
+        Dim remoteip As String = textipmgmt.Text
         Dim runcmd As String = "c:\windows\system32\cmd.exe"
         Dim mgremote As String = "/c compmgmt.msc /computer:"
         Dim mglocal As String = "/c compmgmt.msc"
@@ -9,10 +9,10 @@ Public Class formpcmanager
             MsgBox("Please Insert IP Address", MsgBoxStyle.Exclamation)
             lbnerror.Text = ""
         Else
-            If pingip(localip) = True Then
+            If pingip(remoteip) = True Then
                 ' With /c, cmd exits once it has started the console. Hide keeps the cmd window
                 ' out of sight.
-                Shell(runcmd & " " & mgremote & localip, AppWinStyle.Hide)
+                Shell(runcmd & " " & mgremote & remoteip, AppWinStyle.Hide)
             Else
                 lbnerror.Text = "IP Address is shutdown or Incorrect"
                 ' Leaving here keeps the dialog open so the address can be corrected.

@@ -9,7 +9,7 @@ Public Class formpsexec
     Private Sub btnpsexec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnpsexec.Click
 
         Dim machineadmin As String
-        Dim myPCName As String
+        Dim remotecmd As String
         Dim app As String
         Dim admin As String
 
@@ -19,7 +19,7 @@ Public Class formpsexec
         ' that any process listing shows.
         admin = "-u " & globalvar.serverdomain & "\" & globalvar.userdomain
 
-        myPCName = "cmd.exe"
+        remotecmd = "cmd.exe"
 
         If textippsexec.Text = "" Then
             MsgBox("Please Insert IP Address", MsgBoxStyle.Exclamation)
@@ -35,7 +35,7 @@ Public Class formpsexec
         If pingip(machineadmin) Then
 
             ' Wait is False, so PsExec runs in its own window without blocking this dialog.
-            Shell(app & " " & admin & " \\" & machineadmin & " " & myPCName, AppWinStyle.NormalFocus, False, -1)
+            Shell(app & " " & admin & " \\" & machineadmin & " " & remotecmd, AppWinStyle.NormalFocus, False, -1)
           
         Else
             lbnerror.Text = "IP Address is shutdown or Incorrect"

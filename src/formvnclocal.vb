@@ -27,7 +27,7 @@ Public Class formvnclocal
                         p.Start()
                         p.Dispose()
 
-                        Dim dupe As Object
+                        Dim dupe As Boolean
                         dupe = False
                         ' Compares case-insensitively so the same name typed differently is listed
                         ' once; an address is added only after the viewer has started.
@@ -49,7 +49,7 @@ Public Class formvnclocal
                         p.Start()
                         p.Dispose()
 
-                        Dim dupe As Object
+                        Dim dupe As Boolean
                         dupe = False
                         For i = 0 To comboip.Items.Count - 1
                             If UCase(ipvnclocal) = UCase(comboip.Items.Item(i)) Then

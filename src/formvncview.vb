@@ -17,7 +17,7 @@ Public Class formvncview
     ''' </summary>
     Private Sub btnvncview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnvncview.Click
      
-        Dim ipvncfull As String = comboip.Text
+        Dim ipvncview As String = comboip.Text
         lbnerrorview.Text = ""
 
         ' Only an empty field is rejected; any other text goes straight to the ping.
@@ -26,9 +26,9 @@ Public Class formvncview
             lbnerrorview.Text = ""
         Else
             Try
-                If My.Computer.Network.Ping(ipvncfull) = True Then
+                If My.Computer.Network.Ping(ipvncview) = True Then
                     Dim p As New Process()
-                    Dim ps As ProcessStartInfo = New ProcessStartInfo("c:\Program Files\LordeLio\vncviewer.exe", ipvncfull & " /viewonly /user " & globalvar.userdomain & " /password " & globalvar.passdomain & " /autoreconnect 5")
+                    Dim ps As ProcessStartInfo = New ProcessStartInfo("c:\Program Files\LordeLio\vncviewer.exe", ipvncview & " /viewonly /user " & globalvar.userdomain & " /password " & globalvar.passdomain & " /autoreconnect 5")
 
                     ps.UseShellExecute = False
                     ps.RedirectStandardOutput = True
@@ -36,17 +36,17 @@ Public Class formvncview
                     p.Start()
                     p.Dispose()
 
-                    Dim dupe As Object
+                    Dim dupe As Boolean
                     dupe = False
                     For i = 0 To comboip.Items.Count - 1
                         ' Case-insensitive match keeps one entry per address; entries are added
                         ' only after a successful launch.
-                        If UCase(ipvncfull) = UCase(comboip.Items.Item(i)) Then
+                        If UCase(ipvncview) = UCase(comboip.Items.Item(i)) Then
                             dupe = True
                         End If
                     Next
                     If dupe = False Then
-                        comboip.Items.Add(ipvncfull)
+                        comboip.Items.Add(ipvncview)
                     End If
 
                 Else

@@ -11,7 +11,7 @@ Public Class formvnfull
         value = comboip.Text
         lbnerror.Text = ""
 
-        Dim ipflag As Object
+        Dim ipflag As Boolean
         Try
 
 
